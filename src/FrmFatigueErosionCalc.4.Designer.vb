@@ -1,0 +1,4 @@
+Partial Class FrmFatigueErosionCalc
+    Inherits System.Windows.Forms.Form
+
+End Class

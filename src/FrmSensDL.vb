@@ -1,0 +1,13 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Shows the fixed design life plot report when the form opens.
+''' </summary>
+Public Class FrmSensDL
+    Private Sub FrmSensDL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The report file must exist at this absolute path on every install.
+        Me.CrystalViewSensDL.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\SensDL.rpt"
+
+    End Sub
+
+End Class

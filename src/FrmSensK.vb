@@ -1,0 +1,13 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+Public Class FrmSensK
+    ''' <summary>
+    ''' The viewer name ends in a lowercase k, unlike the form name.
+    ''' </summary>
+    Private Sub FrmSensK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The report file must exist at this absolute path on every install.
+        Me.CrystalViewSensk.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\Sensk.rpt"
+
+    End Sub
+
+End Class

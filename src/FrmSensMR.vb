@@ -1,0 +1,13 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Shows the fixed flexural strength plot report when the form opens.
+''' </summary>
+Public Class FrmSensMR
+    Private Sub FrmSensMR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The report file must exist at this absolute path on every install.
+        Me.CrystalViewSensMR.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\SensMR.rpt"
+
+    End Sub
+
+End Class

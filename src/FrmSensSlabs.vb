@@ -1,0 +1,13 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+Public Class FrmSensSlabs
+    ''' <summary>
+    ''' This viewer and handler reuse the reliability form's names but show slab cracking.
+    ''' </summary>
+    Private Sub FrmSensRB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The report file must exist at this absolute path on every install.
+        Me.CrystalViewSensRB.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\SensSlabs.rpt"
+
+    End Sub
+
+End Class

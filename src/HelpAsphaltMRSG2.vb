@@ -1,0 +1,26 @@
+Public Class HelpAsphaltMRSG2
+
+    Private Sub HelpAsphaltMRSG2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        OleDbConnection1.Open()
+        Dim DesignMRSG As Double
+        Dim reader0 As OleDb.OleDbDataReader = MRSG.ExecuteReader(CommandBehavior.SingleRow)
+        If reader0.Read Then
+            MRSG1.Text = reader0(0)
+            DesignMRSG = reader0(1)
+        End If
+        reader0.Close()
+        ' DesignMRSG stays 0 when no Results row exists, so the warning then shows.
+        If DesignMRSG < 3000 Then
+            Label3.Visible = True
+            Label4.Visible = True
+        Else
+            Label3.Visible = False
+            Label4.Visible = False
+        End If
+        ' Rounding comes after the check, so 2999.96 warns yet displays 3000.
+        MRSG2.Text = Math.Round(DesignMRSG, 1)
+        OleDbConnection1.Close()
+    End Sub
+
+End Class
