@@ -1,0 +1,40 @@
+''' <summary>
+''' Drives the program's screens as a person does, on a fresh database for each test.
+''' </summary>
+Module Screens
+
+    ''' <summary>Deletes the database beside the tests, so the stand-in builds it again from the schema.</summary>
+    Sub FreshDatabase()
+        For Each file As String In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.mdb")
+            IO.File.Delete(file)
+        Next
+    End Sub
+
+    ''' <summary>Creates the screen and shows it, so its Load runs.</summary>
+    Function Open(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Runs the action and returns the text of every message box it showed, each closed at once.</summary>
+    Function Messages(ByVal action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           seen.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        action()
+        timer.Stop()
+        timer.Dispose()
+        Return seen
+    End Function
+
+End Module
