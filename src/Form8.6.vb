@@ -18,20 +18,25 @@ Partial Public Class Form8
 #End Region
 
     ''' <summary>
-    ''' Checks the value typed for the material picked in CBLayer3 when the box loses focus. Each
+    ''' Checks the value typed for the material picked in the box's own layer combo (CBLayer1,
+    ''' CBLayer2 or CBLayer3) when the modulus box of that layer loses focus. Each
     ''' material has its own psi and MPa range and default. A missing or non-numeric entry gets the
     ''' default, and any other entry is pulled to the nearest limit. The result is written back to
     ''' the box. This only runs on Leave, so changing the material or unit later does not recheck
     ''' the text here.
     ''' </summary>
-    Private Sub txtmrsg3_OnLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMRSG3.Leave
+    Private Sub txtmrsg3_OnLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMRSG1.Leave, txtMRSG2.Leave, txtMRSG3.Leave
 
         Dim MRSG1 As Double
+        Dim box As TextBox = sender
+        Dim layer As ComboBox = CBLayer3
+        If box Is txtMRSG1 Then layer = CBLayer1
+        If box Is txtMRSG2 Then layer = CBLayer2
 
 
         ' The eight index blocks are separate Ifs, but only the one equal to SelectedIndex runs.
         ' With no selection (-1), the text is left exactly as typed.
-        If CBLayer3.SelectedIndex = 0 Then 'crushed stone
+        If layer.SelectedIndex = 0 Then 'crushed stone
 
             ' The psi branch is taken whenever RadMetric is unchecked, so it also applies when
             ' neither unit button is checked.
@@ -42,7 +47,7 @@ Partial Public Class Form8
                     ' Double.Parse uses the current culture and accepts group separators, so
                     ' "1,500,000" parses in an English culture. Blank or non-numeric text throws
                     ' FormatException and falls to the default below.
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -83,7 +88,7 @@ Partial Public Class Form8
 
                 ' Double.ToString drops group separators, so an entry of "1,500,000" is written
                 ' back as "1500000".
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -95,7 +100,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -129,7 +134,7 @@ Partial Public Class Form8
                     MRSG1 = 13800
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -138,13 +143,13 @@ Partial Public Class Form8
         ' Every material block repeats the same steps in the same order: parse, warn, default,
         ' clamp low, clamp high, write back. The limits in each MessageBox text are typed
         ' separately from the numbers in the tests, so change both together.
-        If CBLayer3.SelectedIndex = 1 Then 'coarse graind soil
+        If layer.SelectedIndex = 1 Then 'coarse graind soil
 
             If RadMetric.Checked = False Then
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -176,7 +181,7 @@ Partial Public Class Form8
                     MRSG1 = 1000000
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -185,7 +190,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -215,7 +220,7 @@ Partial Public Class Form8
                     MRSG1 = 6900
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -223,13 +228,13 @@ Partial Public Class Form8
         End If
 
 
-        If CBLayer3.SelectedIndex = 2 Then 'sand
+        If layer.SelectedIndex = 2 Then 'sand
 
             If RadMetric.Checked = False Then
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -259,7 +264,7 @@ Partial Public Class Form8
                     MRSG1 = 1000000
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -268,7 +273,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -298,7 +303,7 @@ Partial Public Class Form8
                     MRSG1 = 6900
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -308,13 +313,13 @@ Partial Public Class Form8
 
         ' Indices 3 and 4 both carry the comment silt, but they have different limits. The index
         ' alone decides which set applies.
-        If CBLayer3.SelectedIndex = 3 Then 'silt 
+        If layer.SelectedIndex = 3 Then 'silt 
 
             If RadMetric.Checked = False Then
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -341,7 +346,7 @@ Partial Public Class Form8
                     MRSG1 = 1000000
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -350,7 +355,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -377,7 +382,7 @@ Partial Public Class Form8
                     MRSG1 = 6900
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -387,13 +392,13 @@ Partial Public Class Form8
 
         ' This range (40,000-300,000 psi, 275-2,100 MPa) is narrower than the one for index 3, and
         ' so is its default.
-        If CBLayer3.SelectedIndex = 4 Then 'silt
+        If layer.SelectedIndex = 4 Then 'silt
 
             If RadMetric.Checked = False Then
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -420,7 +425,7 @@ Partial Public Class Form8
                     MRSG1 = 300000
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -429,7 +434,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -456,7 +461,7 @@ Partial Public Class Form8
                     MRSG1 = 2100
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -464,13 +469,13 @@ Partial Public Class Form8
         End If
 
 
-        If CBLayer3.SelectedIndex = 5 Then 'clay
+        If layer.SelectedIndex = 5 Then 'clay
 
             If RadMetric.Checked = False Then
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -497,7 +502,7 @@ Partial Public Class Form8
                     MRSG1 = 70000
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -506,7 +511,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -533,7 +538,7 @@ Partial Public Class Form8
                     MRSG1 = 500
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -541,13 +546,13 @@ Partial Public Class Form8
         End If
 
 
-        If CBLayer3.SelectedIndex = 6 Then 'sat clay
+        If layer.SelectedIndex = 6 Then 'sat clay
 
             If RadMetric.Checked = False Then
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -574,7 +579,7 @@ Partial Public Class Form8
                     MRSG1 = 45000
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -583,7 +588,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -610,7 +615,7 @@ Partial Public Class Form8
                     MRSG1 = 310
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -620,13 +625,13 @@ Partial Public Class Form8
 
         ' In most blocks the default is the midpoint of the range. Here 22,000 psi is used, while
         ' the midpoint of 3,000-40,000 is 21,500.
-        If CBLayer3.SelectedIndex = 7 Then 'peat
+        If layer.SelectedIndex = 7 Then 'peat
 
             If RadMetric.Checked = False Then
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -653,7 +658,7 @@ Partial Public Class Form8
                     MRSG1 = 40000
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 
@@ -662,7 +667,7 @@ Partial Public Class Form8
 
                 Try
 
-                    MRSG1 = Double.Parse(Me.txtMRSG3.Text)
+                    MRSG1 = Double.Parse(box.Text)
 
                 Catch ex As FormatException
 
@@ -691,7 +696,7 @@ Partial Public Class Form8
                     MRSG1 = 275
                 End If
 
-                Me.txtMRSG3.Text = MRSG1.ToString
+                box.Text = MRSG1.ToString
 
             End If
 

@@ -37,4 +37,9 @@ Module Screens
         Return seen
     End Function
 
+    ''' <summary>Raises the box's Leave event, as moving the focus out of it does.</summary>
+    Sub Leave(ByVal box As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
+    End Sub
+
 End Module
