@@ -51,9 +51,11 @@ Public Class CalculateMRSG
 
         ' Setting the box false and then true makes CheckedChanged fire even when it was already
         ' checked, so txtMRSG is recomputed from the loaded inputs instead of showing the stored
-        ' value.
-        radbtnCA.Checked = False
-        radbtnCA.Checked = True
+        ' value. Checking radbtnResMod above has already fired its own handler.
+        If RadMRSG = 1 Then
+            radbtnCA.Checked = False
+            radbtnCA.Checked = True
+        End If
     End Sub
 
     Private Sub radbtnCA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radbtnCA.CheckedChanged

@@ -10,6 +10,19 @@ Module Screens
         Next
     End Sub
 
+    ''' <summary>Runs one SQL statement on the program's database, its ? placeholders bound to the values in order.</summary>
+    Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Dim connection = New HelpAsphaltMRSG2().OleDbConnection1
+        connection.Open()
+        Using command As New Mono.Data.Sqlite.SqliteCommand(sql, connection.Sqlite)
+            For Each value As Object In values
+                command.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = value})
+            Next
+            command.ExecuteNonQuery()
+        End Using
+        connection.Close()
+    End Sub
+
     ''' <summary>Creates the screen and shows it, so its Load runs.</summary>
     Function Open(Of T As {Form, New})() As T
         Dim f As New T
