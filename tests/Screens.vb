@@ -3,8 +3,14 @@
 ''' </summary>
 Module Screens
 
-    ''' <summary>Deletes the database beside the tests, so the stand-in builds it again from the schema.</summary>
+    ''' <summary>
+    ''' Closes the screens an earlier test left open and deletes the database beside the tests, so
+    ''' the stand-in builds it again from the schema.
+    ''' </summary>
     Sub FreshDatabase()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
         For Each file As String In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.mdb")
             IO.File.Delete(file)
         Next
@@ -23,6 +29,29 @@ Module Screens
         connection.Close()
     End Sub
 
+    ''' <summary>
+    ''' Starts the program with these arguments, as a person does, and returns the class name of the
+    ''' screen it opens and, after a colon, the texts that screen shows; then closes it.
+    ''' </summary>
+    Function Started(ByVal ParamArray args() As String) As String
+        FreshDatabase()
+        Dim shown As String = Nothing
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   Dim f As Form = Application.OpenForms(0)
+                                   shown = f.GetType().Name & ":" & Texts(f)
+                                   f.Close()
+                               End Sub
+        timer.Start()
+        Start.Main(args)
+        Return shown
+    End Function
+
+    Private Function Texts(ByVal c As Control) As String
+        Return c.Text & " " & String.Join(" ", c.Controls.Cast(Of Control)().Select(Function(child) Texts(child)))
+    End Function
+
     ''' <summary>Creates the screen and shows it, so its Load runs.</summary>
     Function Open(Of T As {Form, New})() As T
         Dim f As New T
@@ -36,7 +65,7 @@ Module Screens
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.GetType().Name = "MessageBoxForm" Then
                                            seen.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                                            f.Close()
@@ -44,9 +73,11 @@ Module Screens
                                    Next
                                End Sub
         timer.Start()
-        action()
-        timer.Stop()
-        timer.Dispose()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
         Return seen
     End Function
 
