@@ -12,7 +12,8 @@ Public Class ResultTests
                     values.Add(CStr((t + 1) * 10000 + row * 100 + c))
                 Next
                 values.Add(row)
-                Dim columns = Enumerable.Range(1, 10).Select(Function(c) tables(t)(1) & c & " = ?")
+                Dim prefix = tables(t)(1)
+                Dim columns = Enumerable.Range(1, 10).Select(Function(c) prefix & c & " = ?")
                 Execute("UPDATE " & tables(t)(0) & " SET " & String.Join(", ", columns) & " WHERE ID = ?", values.ToArray())
             Next
         Next
