@@ -42,10 +42,10 @@ Partial Public Class Form8
             ConverterEN = 6.895E-03
         End If
 
-        ' Both boxes are parsed whichever input is selected. Double.Parse throws FormatException
-        ' on empty or non-numeric text, so the disabled box must still hold a number.
-        CA = Double.Parse(txtCA.Text)
-        Res = Double.Parse(txtResMod.Text)
+        ' Only the box for the selected input is parsed. Double.Parse throws FormatException
+        ' on empty or non-numeric text, so the selected box must hold a number.
+        If radbtnCA.Checked = True Then CA = Double.Parse(txtCA.Text)
+        If radbtnCA.Checked = False Then Res = Double.Parse(txtResMod.Text)
 
         'Check which radiobutton is activated
         If radbtnCA.Checked = True Then
