@@ -1286,7 +1286,8 @@ Partial Public Class Form8
         If CBLayers.SelectedIndex = 1 Then
             ' Parses the box written during the modulus check, so the clamped value is the one
             ' scaled. If no type is chosen for layer 1, the text is used as typed.
-            MRSG1 = Double.Parse(txtMRSG1.Text) * convertermodulus_r_k
+            Double.TryParse(txtMRSG1.Text, MRSG1)
+            MRSG1 = MRSG1 * convertermodulus_r_k
             ' Thickness has only a lower bound, 2 in or 50 mm. No upper limit is applied.
             If RadMetric.Checked = False Then
                 Try
@@ -1365,7 +1366,8 @@ Partial Public Class Form8
         ' same thickness rules.
         If CBLayers.SelectedIndex = 2 Then
             ' Reads the box written during the modulus check and scales it to psi.
-            MRSG1 = Double.Parse(txtMRSG1.Text) * convertermodulus_r_k
+            Double.TryParse(txtMRSG1.Text, MRSG1)
+            MRSG1 = MRSG1 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK1 = Double.Parse(txtSGTHK1.Text)
@@ -1408,7 +1410,8 @@ Partial Public Class Form8
             ' below.
             SGTHK1 = Double.Parse(txtSGTHK1.Text) * convertervalue
             ' If no type is chosen for layer 2, this is the text as typed.
-            MRSG2 = Double.Parse(txtMRSG2.Text) * convertermodulus_r_k
+            Double.TryParse(txtMRSG2.Text, MRSG2)
+            MRSG2 = MRSG2 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK2 = Double.Parse(txtSGTHK2.Text)
@@ -1477,7 +1480,8 @@ Partial Public Class Form8
         ' Three layers: the same layer-1 and layer-2 rules as before, then layer 3.
         If CBLayers.SelectedIndex = 3 Then
             ' Reads the checked box and scales it to psi.
-            MRSG1 = Double.Parse(txtMRSG1.Text) * convertermodulus_r_k
+            Double.TryParse(txtMRSG1.Text, MRSG1)
+            MRSG1 = MRSG1 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK1 = Double.Parse(txtSGTHK1.Text)
@@ -1519,7 +1523,8 @@ Partial Public Class Form8
             ' Converted to inches before layer 2 is read.
             SGTHK1 = Double.Parse(txtSGTHK1.Text) * convertervalue
             ' Scaled to psi like layer 1.
-            MRSG2 = Double.Parse(txtMRSG2.Text) * convertermodulus_r_k
+            Double.TryParse(txtMRSG2.Text, MRSG2)
+            MRSG2 = MRSG2 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK2 = Double.Parse(txtSGTHK2.Text)
@@ -1561,7 +1566,8 @@ Partial Public Class Form8
             ' Converted to inches before layer 3 is read.
             SGTHK2 = Double.Parse(txtSGTHK2.Text) * convertervalue
             ' If no type is chosen for layer 3, this is the text as typed.
-            MRSG3 = Double.Parse(txtMRSG3.Text) * convertermodulus_r_k
+            Double.TryParse(txtMRSG3.Text, MRSG3)
+            MRSG3 = MRSG3 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK3 = Double.Parse(txtSGTHK3.Text)
