@@ -1110,7 +1110,7 @@ Partial Public Class Form8
             ' The modulus is read again from the text box rather than taken from the validation
             ' above. That is why the clamped, written-back value is the one that reaches the
             ' regression. Metric input is scaled by mrFactor into the units of the English ranges.
-            mrsb1 = Double.Parse(txtMRSG1.Text) * mrFactor
+            If Double.TryParse(txtMRSG1.Text, mrsb1) Then mrsb1 = mrsb1 * mrFactor
             If Not RadMetric.Checked Then
                 Try
                     thk1 = Double.Parse(txtSGTHK1.Text)
@@ -1172,7 +1172,7 @@ Partial Public Class Form8
         ' Two layers: the thickness of each layer is validated again in this branch rather than
         ' shared with the one-layer branch. Only the branch that matches CBLayers runs.
         If CBLayers.SelectedIndex = 2 Then
-            mrsb1 = Double.Parse(txtMRSG1.Text) * mrFactor
+            If Double.TryParse(txtMRSG1.Text, mrsb1) Then mrsb1 = mrsb1 * mrFactor
             If Not RadMetric.Checked Then
                 Try
                     thk1 = Double.Parse(txtSGTHK1.Text)
@@ -1210,7 +1210,7 @@ Partial Public Class Form8
             thk1 = Double.Parse(txtSGTHK1.Text) * thkFactor
             ' The layer 2 modulus is read from its corrected box in the same way as layer 1, then
             ' scaled into English units.
-            mrsb2 = Double.Parse(txtMRSG2.Text) * mrFactor
+            If Double.TryParse(txtMRSG2.Text, mrsb2) Then mrsb2 = mrsb2 * mrFactor
             If Not RadMetric.Checked Then
                 Try
                     thk2 = Double.Parse(txtSGTHK2.Text)
@@ -1265,7 +1265,7 @@ Partial Public Class Form8
         ' Three layers: all three thicknesses are validated here, and all three moduli are read
         ' from their corrected boxes before the regression runs three times.
         If CBLayers.SelectedIndex = 3 Then
-            mrsb1 = Double.Parse(txtMRSG1.Text) * mrFactor
+            If Double.TryParse(txtMRSG1.Text, mrsb1) Then mrsb1 = mrsb1 * mrFactor
             If Not RadMetric.Checked Then
                 Try
                     thk1 = Double.Parse(txtSGTHK1.Text)
@@ -1301,7 +1301,7 @@ Partial Public Class Form8
                 txtSGTHK1.Text = thk1.ToString
             End If
             thk1 = Double.Parse(txtSGTHK1.Text) * thkFactor
-            mrsb2 = Double.Parse(txtMRSG2.Text) * mrFactor
+            If Double.TryParse(txtMRSG2.Text, mrsb2) Then mrsb2 = mrsb2 * mrFactor
             If Not RadMetric.Checked Then
                 Try
                     thk2 = Double.Parse(txtSGTHK2.Text)
@@ -1337,7 +1337,7 @@ Partial Public Class Form8
                 txtSGTHK2.Text = thk2.ToString
             End If
             thk2 = Double.Parse(txtSGTHK2.Text) * thkFactor
-            mrsb3 = Double.Parse(txtMRSG3.Text) * mrFactor
+            If Double.TryParse(txtMRSG3.Text, mrsb3) Then mrsb3 = mrsb3 * mrFactor
             If Not RadMetric.Checked Then
                 Try
                     thk3 = Double.Parse(txtSGTHK3.Text)
