@@ -22,6 +22,7 @@ Partial Public Class FrmFatigueErosionCalc
         ' One connection serves every query below in turn. It stays open until the last reader is
         ' closed at the end of the method.
         OleDbConnection1.Open()
+        Try
 
         ' SingleRow means only the first row is used and any further rows are ignored. If no row
         ' comes back, Read is False and the ten fields keep the text they already had. The row
@@ -558,9 +559,10 @@ Partial Public Class FrmFatigueErosionCalc
         ResultsReader.Close()
 
 
-        ' This runs only after every reader has been closed, and only when no query or conversion
-        ' above has thrown.
-        OleDbConnection1.Close()
+        Finally
+            ' This runs whether or not a query or conversion above has thrown.
+            OleDbConnection1.Close()
+        End Try
 
 
     End Sub
