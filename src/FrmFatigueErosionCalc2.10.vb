@@ -14,7 +14,8 @@ Partial Public Class FrmFatigueErosionCalc2
         ' it will fail when it executes.
         OleDbConnection1.Open()
 
-        Dim dr As System.Data.OleDb.OleDbDataReader
+        Dim dr As System.Data.OleDb.OleDbDataReader = Nothing
+        Try
         ' SingleRow tells the provider only the first row is wanted, and only that row is read
         ' here. Extra rows returned by the command are ignored, so the command alone decides which
         ' stored result is shown.
@@ -453,8 +454,11 @@ Partial Public Class FrmFatigueErosionCalc2
         End If
         dr.Close()
 
-        ' This point is reached only if every read above succeeded.
-        OleDbConnection1.Close()
+        Finally
+            ' This point is reached whether or not every read above succeeded.
+            If dr IsNot Nothing Then dr.Close()
+            OleDbConnection1.Close()
+        End Try
 
     End Sub
 
