@@ -5,8 +5,8 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 Public Class FrmSensDL
     Private Sub FrmSensDL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The report file must exist at this absolute path on every install.
-        Me.CrystalViewSensDL.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\SensDL.rpt"
+        ' The report file must exist in the SPImages folder under the application folder.
+        Me.CrystalViewSensDL.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\SensDL.rpt")
 
     End Sub
 
