@@ -16,6 +16,7 @@ Partial Public Class rounding
         ' One connection serves every read. Each reader must be closed before the next
         ' ExecuteReader, because an OLE DB connection allows only one open reader.
         OleDbConnection1.Open()
+        Try
         Dim rnd1 As OleDb.OleDbDataReader = RNDRD5.ExecuteReader(CommandBehavior.SingleRow)
         Dim DT As Double
         If rnd1.Read() Then
@@ -118,7 +119,9 @@ Partial Public Class rounding
         End If
         rnd13.Close()
 
-        OleDbConnection1.Close()
+        Finally
+            OleDbConnection1.Close()
+        End Try
 
     End Sub
 
