@@ -17,6 +17,7 @@ Public Class Rounding2
         ' All readers share this one connection, so each must be closed before the next command
         ' runs.
         OleDbConnection1.Open()
+        Try
         'design thickness to 2 decimal places
         Dim rndrd5read As System.Data.OleDb.OleDbDataReader = RNDRD5.ExecuteReader(CommandBehavior.SingleRow)
         ' With no row for that ID, Read is False and the box stays blank.
@@ -71,6 +72,8 @@ Public Class Rounding2
         rndrd8aread.Close()
         rndrd8aread.Close()
 
-        OleDbConnection1.Close()
+        Finally
+            OleDbConnection1.Close()
+        End Try
     End Sub
 End Class
