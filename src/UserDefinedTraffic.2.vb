@@ -22,17 +22,17 @@ Partial Public Class UserDefinedTraffic
             ' Assigning Text raises this box's TextChanged handler, so every loaded value passes
             ' the IsNumeric check. A stored value that is not numeric shows as 0 and is later
             ' saved as 0. The Object is converted to String at run time. A NULL column arrives as
-            ' DBNull, which cannot convert and throws, and the connection is then left open.
-            txtTCS1.Text = rd(0)
-            txtTCS2.Text = rd(1)
-            txtTCS3.Text = rd(2)
-            txtTCS4.Text = rd(3)
-            txtTCS5.Text = rd(4)
-            txtTCS6.Text = rd(5)
-            txtTCS7.Text = rd(6)
-            txtTCS8.Text = rd(7)
-            txtTCS9.Text = rd(8)
-            txtTCS10.Text = rd(9)
+            ' DBNull, whose text is empty, so the box shows 0.
+            txtTCS1.Text = rd(0).ToString()
+            txtTCS2.Text = rd(1).ToString()
+            txtTCS3.Text = rd(2).ToString()
+            txtTCS4.Text = rd(3).ToString()
+            txtTCS5.Text = rd(4).ToString()
+            txtTCS6.Text = rd(5).ToString()
+            txtTCS7.Text = rd(6).ToString()
+            txtTCS8.Text = rd(7).ToString()
+            txtTCS9.Text = rd(8).ToString()
+            txtTCS10.Text = rd(9).ToString()
         End If
         rd.Close()
         OleDbConnection1.Close()
@@ -149,7 +149,8 @@ Partial Public Class UserDefinedTraffic
         End With
         ' Each command runs in its own Open/Close with no transaction. If a later command fails,
         ' the rows already written stay written and the rest keep their old values. The exception
-        ' also leaves the connection open, and the form stays open.
+        ' also leaves the connection open until the next click closes it, and the form stays open.
+        OleDbConnection1.Close()
         OleDbConnection1.Open()
         SA1.ExecuteNonQuery()
         OleDbConnection1.Close()
@@ -255,8 +256,9 @@ Partial Public Class UserDefinedTraffic
             ' Assigning 0 stores the text "0", which raises TextChanged again. IsNumeric("0") is
             ' true, so that second call stops without changing anything. An emptied box, or a lone
             ' "-" or "." typed as the first character, is not numeric and becomes "0" at once.
-            ' Setting Text puts the caret at the start, so typing 5 next gives "50".
+            ' The 0 is then selected, so typing 5 next gives "5".
             txtTCS1.Text = 0
+            txtTCS1.SelectAll()
         End If
     End Sub
 
