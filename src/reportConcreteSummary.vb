@@ -29,25 +29,31 @@ Public Class ReportConcreteSummary
         Dim dowel As Double
         OleDbConnection1.Open()
         Dim StView As System.Data.OleDb.OleDbDataReader = ReportFormat.ExecuteReader(CommandBehavior.SingleRow)
-        If StView.Read Then
-            ' Late-bound conversion to Double. A null or non-numeric column value throws here.
-            reportType = StView.Item(0)
-        End If
-        ' The reader is closed before the connection. The second query then reopens the same
-        ' connection.
-        StView.Close()
-        OleDbConnection1.Close()
+        Try
+            If StView.Read Then
+                ' Late-bound conversion to Double. A null or non-numeric column value throws here.
+                reportType = StView.Item(0)
+            End If
+        Finally
+            ' The reader is closed before the connection. The second query then reopens the same
+            ' connection.
+            StView.Close()
+            OleDbConnection1.Close()
+        End Try
 
 
         OleDbConnection1.Open()
         Dim StView2 As System.Data.OleDb.OleDbDataReader = RDDowelExcept.ExecuteReader(CommandBehavior.SingleRow)
-        If StView2.Read Then
-            ' The flag comes from the ProjectName column of row 2. It must hold text that converts
-            ' to 0 or 1 to select any report.
-            dowel = StView2.Item(0)
-        End If
-        StView2.Close()
-        OleDbConnection1.Close()
+        Try
+            If StView2.Read Then
+                ' The flag comes from the ProjectName column of row 2. It must hold text that converts
+                ' to 0 or 1 to select any report.
+                dowel = StView2.Item(0)
+            End If
+        Finally
+            StView2.Close()
+            OleDbConnection1.Close()
+        End Try
 
         ' Flag 0 uses the plain files. Types 1-6 are asphalt summaries (4-6 metric), 7-8 concrete,
         ' 9-14 the CNB asphalt variants, and 15-16 the NoBase concrete ones.
