@@ -5,8 +5,8 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 Public Class FrmSensMR
     Private Sub FrmSensMR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The report file must exist at this absolute path on every install.
-        Me.CrystalViewSensMR.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\SensMR.rpt"
+        ' The report file must exist in the SPImages folder under the application folder.
+        Me.CrystalViewSensMR.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\SensMR.rpt")
 
     End Sub
 

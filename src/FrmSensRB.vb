@@ -5,8 +5,8 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 Public Class FrmSensRB
     Private Sub FrmSensRB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The report file must exist at this absolute path on every install.
-        Me.CrystalViewSensRB.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\SensRB.rpt"
+        ' The report file must exist in the SPImages folder under the application folder.
+        Me.CrystalViewSensRB.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\SensRB.rpt")
 
     End Sub
 

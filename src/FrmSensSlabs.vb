@@ -5,8 +5,8 @@ Public Class FrmSensSlabs
     ''' This viewer and handler reuse the reliability form's names but show slab cracking.
     ''' </summary>
     Private Sub FrmSensRB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The report file must exist at this absolute path on every install.
-        Me.CrystalViewSensRB.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\SensSlabs.rpt"
+        ' The report file must exist in the SPImages folder under the application folder.
+        Me.CrystalViewSensRB.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\SensSlabs.rpt")
 
     End Sub
 

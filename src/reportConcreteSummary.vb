@@ -59,54 +59,53 @@ Public Class ReportConcreteSummary
         ' 9-14 the CNB asphalt variants, and 15-16 the NoBase concrete ones.
         If dowel = 0 Then
             If reportType = 1 Then
-                ' Paths are absolute and sit in the same folder as the database file. Moving the
-                ' install breaks both.
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\AsphaltSummary1.rpt"
+                ' The report files sit in the SPImages folder under the application folder.
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\AsphaltSummary1.rpt")
             End If
             If reportType = 2 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\AsphaltSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\AsphaltSummary2.rpt")
             End If
             If reportType = 3 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\AsphaltSummary3.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\AsphaltSummary3.rpt")
             End If
             If reportType = 4 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricAsphaltSummary1.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricAsphaltSummary1.rpt")
             End If
             If reportType = 5 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricAsphaltSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricAsphaltSummary2.rpt")
             End If
             If reportType = 6 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricAsphaltSummary3.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricAsphaltSummary3.rpt")
             End If
             If reportType = 7 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\ConcreteSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\ConcreteSummary2.rpt")
             End If
             If reportType = 8 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricConcreteSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricConcreteSummary2.rpt")
             End If
             If reportType = 9 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\AsphaltSummary1CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\AsphaltSummary1CNB.rpt")
             End If
             If reportType = 10 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\AsphaltSummary2CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\AsphaltSummary2CNB.rpt")
             End If
             If reportType = 11 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\AsphaltSummary3CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\AsphaltSummary3CNB.rpt")
             End If
             If reportType = 12 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricAsphaltSummary1CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricAsphaltSummary1CNB.rpt")
             End If
             If reportType = 13 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricAsphaltSummary2CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricAsphaltSummary2CNB.rpt")
             End If
             If reportType = 14 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricAsphaltSummary3CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricAsphaltSummary3CNB.rpt")
             End If
             If reportType = 15 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\ConcreteSummaryNoBase.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\ConcreteSummaryNoBase.rpt")
             End If
             If reportType = 16 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\MetricConcreteSummaryNoBase.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\MetricConcreteSummaryNoBase.rpt")
             End If
         End If
 
@@ -115,52 +114,52 @@ Public Class ReportConcreteSummary
         ' the comparisons are exact.
         If dowel = 1 Then
             If reportType = 1 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DAsphaltSummary1.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DAsphaltSummary1.rpt")
             End If
             If reportType = 2 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DAsphaltSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DAsphaltSummary2.rpt")
             End If
             If reportType = 3 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DAsphaltSummary3.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DAsphaltSummary3.rpt")
             End If
             If reportType = 4 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricAsphaltSummary1.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricAsphaltSummary1.rpt")
             End If
             If reportType = 5 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricAsphaltSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricAsphaltSummary2.rpt")
             End If
             If reportType = 6 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricAsphaltSummary3.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricAsphaltSummary3.rpt")
             End If
             If reportType = 7 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DConcreteSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DConcreteSummary2.rpt")
             End If
             If reportType = 8 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricConcreteSummary2.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricConcreteSummary2.rpt")
             End If
             If reportType = 9 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DAsphaltSummary1CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DAsphaltSummary1CNB.rpt")
             End If
             If reportType = 10 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DAsphaltSummary2CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DAsphaltSummary2CNB.rpt")
             End If
             If reportType = 11 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DAsphaltSummary3CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DAsphaltSummary3CNB.rpt")
             End If
             If reportType = 12 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricAsphaltSummary1CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricAsphaltSummary1CNB.rpt")
             End If
             If reportType = 13 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricAsphaltSummary2CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricAsphaltSummary2CNB.rpt")
             End If
             If reportType = 14 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricAsphaltSummary3CNB.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricAsphaltSummary3CNB.rpt")
             End If
             If reportType = 15 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DConcreteSummaryNoBase.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DConcreteSummaryNoBase.rpt")
             End If
             If reportType = 16 Then
-                Me.CrystalConcreteSummary.ReportSource = "C:\Program Files\RALVELIN\StreetPave\SPImages\7DMetricConcreteSummaryNoBase.rpt"
+                Me.CrystalConcreteSummary.ReportSource = System.IO.Path.Combine(Application.StartupPath, "SPImages\7DMetricConcreteSummaryNoBase.rpt")
             End If
         End If
     End Sub
