@@ -13,13 +13,17 @@ Partial Public Class MHelpAsphaltMRSG2
     Private Sub HelpAsphaltMRSG2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         OleDbConnection1.Open()
+        Try
         Dim DesignMRSG As Double
         Dim MRSGReader As OleDb.OleDbDataReader = MRSG.ExecuteReader(CommandBehavior.SingleRow)
+        Try
         If MRSGReader.Read = True Then
             MRSG1.Text = MRSGReader.Item(0)
             DesignMRSG = MRSGReader.Item(1)
         End If
+        Finally
         MRSGReader.Close()
+        End Try
 
         ' 20.69 matches the MPa limit in Label4's text. With no row, DesignMRSG stays 0 and the
         ' warning shows.
@@ -33,7 +37,9 @@ Partial Public Class MHelpAsphaltMRSG2
         ' Display only: 20.68 shows as 20.7 but still warns.
         MRSG2.Text = Math.Round(DesignMRSG, 1)
 
+        Finally
         OleDbConnection1.Close()
+        End Try
 
     End Sub
 End Class
