@@ -40,16 +40,16 @@ Partial Public Class UserDefinedTraffic
         OleDbConnection1.Open()
         rd = SRD3.ExecuteReader(CommandBehavior.SingleRow)
         If rd.Read Then
-            txtTCS11.Text = rd(0)
-            txtTCS12.Text = rd(1)
-            txtTCS13.Text = rd(2)
-            txtTCS14.Text = rd(3)
-            txtTCS15.Text = rd(4)
-            txtTCS16.Text = rd(5)
-            txtTCS17.Text = rd(6)
-            txtTCS18.Text = rd(7)
-            txtTCS19.Text = rd(8)
-            txtTCS20.Text = rd(9)
+            txtTCS11.Text = rd(0).ToString()
+            txtTCS12.Text = rd(1).ToString()
+            txtTCS13.Text = rd(2).ToString()
+            txtTCS14.Text = rd(3).ToString()
+            txtTCS15.Text = rd(4).ToString()
+            txtTCS16.Text = rd(5).ToString()
+            txtTCS17.Text = rd(6).ToString()
+            txtTCS18.Text = rd(7).ToString()
+            txtTCS19.Text = rd(8).ToString()
+            txtTCS20.Text = rd(9).ToString()
         End If
         rd.Close()
         OleDbConnection1.Close()
@@ -57,16 +57,16 @@ Partial Public Class UserDefinedTraffic
         OleDbConnection1.Open()
         rd = TRD1.ExecuteReader(CommandBehavior.SingleRow)
         If rd.Read Then
-            txtTCT1.Text = rd(0)
-            txtTCT2.Text = rd(1)
-            txtTCT3.Text = rd(2)
-            txtTCT4.Text = rd(3)
-            txtTCT5.Text = rd(4)
-            txtTCT6.Text = rd(5)
-            txtTCT7.Text = rd(6)
-            txtTCT8.Text = rd(7)
-            txtTCT9.Text = rd(8)
-            txtTCT10.Text = rd(9)
+            txtTCT1.Text = rd(0).ToString()
+            txtTCT2.Text = rd(1).ToString()
+            txtTCT3.Text = rd(2).ToString()
+            txtTCT4.Text = rd(3).ToString()
+            txtTCT5.Text = rd(4).ToString()
+            txtTCT6.Text = rd(5).ToString()
+            txtTCT7.Text = rd(6).ToString()
+            txtTCT8.Text = rd(7).ToString()
+            txtTCT9.Text = rd(8).ToString()
+            txtTCT10.Text = rd(9).ToString()
         End If
         rd.Close()
         OleDbConnection1.Close()
@@ -74,16 +74,16 @@ Partial Public Class UserDefinedTraffic
         OleDbConnection1.Open()
         rd = TRD3.ExecuteReader(CommandBehavior.SingleRow)
         If rd.Read Then
-            txtTCT11.Text = rd(0)
-            txtTCT12.Text = rd(1)
-            txtTCT13.Text = rd(2)
-            txtTCT14.Text = rd(3)
-            txtTCT15.Text = rd(4)
-            txtTCT16.Text = rd(5)
-            txtTCT17.Text = rd(6)
-            txtTCT18.Text = rd(7)
-            txtTCT19.Text = rd(8)
-            txtTCT20.Text = rd(9)
+            txtTCT11.Text = rd(0).ToString()
+            txtTCT12.Text = rd(1).ToString()
+            txtTCT13.Text = rd(2).ToString()
+            txtTCT14.Text = rd(3).ToString()
+            txtTCT15.Text = rd(4).ToString()
+            txtTCT16.Text = rd(5).ToString()
+            txtTCT17.Text = rd(6).ToString()
+            txtTCT18.Text = rd(7).ToString()
+            txtTCT19.Text = rd(8).ToString()
+            txtTCT20.Text = rd(9).ToString()
         End If
         rd.Close()
         OleDbConnection1.Close()
@@ -91,16 +91,16 @@ Partial Public Class UserDefinedTraffic
         OleDbConnection1.Open()
         rd = TRRD1.ExecuteReader(CommandBehavior.SingleRow)
         If rd.Read Then
-            txtTCTR1.Text = rd(0)
-            txtTCTR2.Text = rd(1)
-            txtTCTR3.Text = rd(2)
-            txtTCTR4.Text = rd(3)
-            txtTCTR5.Text = rd(4)
-            txtTCTR6.Text = rd(5)
-            txtTCTR7.Text = rd(6)
-            txtTCTR8.Text = rd(7)
-            txtTCTR9.Text = rd(8)
-            txtTCTR10.Text = rd(9)
+            txtTCTR1.Text = rd(0).ToString()
+            txtTCTR2.Text = rd(1).ToString()
+            txtTCTR3.Text = rd(2).ToString()
+            txtTCTR4.Text = rd(3).ToString()
+            txtTCTR5.Text = rd(4).ToString()
+            txtTCTR6.Text = rd(5).ToString()
+            txtTCTR7.Text = rd(6).ToString()
+            txtTCTR8.Text = rd(7).ToString()
+            txtTCTR9.Text = rd(8).ToString()
+            txtTCTR10.Text = rd(9).ToString()
         End If
         rd.Close()
         OleDbConnection1.Close()
@@ -108,16 +108,16 @@ Partial Public Class UserDefinedTraffic
         OleDbConnection1.Open()
         rd = TRRD3.ExecuteReader(CommandBehavior.SingleRow)
         If rd.Read Then
-            txtTCTR11.Text = rd(0)
-            txtTCTR12.Text = rd(1)
-            txtTCTR13.Text = rd(2)
-            txtTCTR14.Text = rd(3)
-            txtTCTR15.Text = rd(4)
-            txtTCTR16.Text = rd(5)
-            txtTCTR17.Text = rd(6)
-            txtTCTR18.Text = rd(7)
-            txtTCTR19.Text = rd(8)
-            txtTCTR20.Text = rd(9)
+            txtTCTR11.Text = rd(0).ToString()
+            txtTCTR12.Text = rd(1).ToString()
+            txtTCTR13.Text = rd(2).ToString()
+            txtTCTR14.Text = rd(3).ToString()
+            txtTCTR15.Text = rd(4).ToString()
+            txtTCTR16.Text = rd(5).ToString()
+            txtTCTR17.Text = rd(6).ToString()
+            txtTCTR18.Text = rd(7).ToString()
+            txtTCTR19.Text = rd(8).ToString()
+            txtTCTR20.Text = rd(9).ToString()
         End If
         rd.Close()
         OleDbConnection1.Close()
@@ -265,240 +265,280 @@ Partial Public Class UserDefinedTraffic
     Private Sub txtTCS2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS2.TextChanged
         If Not IsNumeric(txtTCS2.Text) Then
             txtTCS2.Text = 0
+            txtTCS2.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS3.TextChanged
         If Not IsNumeric(txtTCS3.Text) Then
             txtTCS3.Text = 0
+            txtTCS3.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS4.TextChanged
         If Not IsNumeric(txtTCS4.Text) Then
             txtTCS4.Text = 0
+            txtTCS4.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS5.TextChanged
         If Not IsNumeric(txtTCS5.Text) Then
             txtTCS5.Text = 0
+            txtTCS5.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS6.TextChanged
         If Not IsNumeric(txtTCS6.Text) Then
             txtTCS6.Text = 0
+            txtTCS6.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS7.TextChanged
         If Not IsNumeric(txtTCS7.Text) Then
             txtTCS7.Text = 0
+            txtTCS7.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS8.TextChanged
         If Not IsNumeric(txtTCS8.Text) Then
             txtTCS8.Text = 0
+            txtTCS8.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS9.TextChanged
         If Not IsNumeric(txtTCS9.Text) Then
             txtTCS9.Text = 0
+            txtTCS9.SelectAll()
         End If
     End Sub
 
     Private Sub txtTCS10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS10.TextChanged
         If Not IsNumeric(txtTCS10.Text) Then
             txtTCS10.Text = 0
+            txtTCS10.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS11.TextChanged
         If Not IsNumeric(txtTCS11.Text) Then
             txtTCS11.Text = 0
+            txtTCS11.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS12.TextChanged
         If Not IsNumeric(txtTCS12.Text) Then
             txtTCS12.Text = 0
+            txtTCS12.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS13.TextChanged
         If Not IsNumeric(txtTCS13.Text) Then
             txtTCS13.Text = 0
+            txtTCS13.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS14.TextChanged
         If Not IsNumeric(txtTCS14.Text) Then
             txtTCS14.Text = 0
+            txtTCS14.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS15.TextChanged
         If Not IsNumeric(txtTCS15.Text) Then
             txtTCS15.Text = 0
+            txtTCS15.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS16.TextChanged
         If Not IsNumeric(txtTCS16.Text) Then
             txtTCS16.Text = 0
+            txtTCS16.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS17.TextChanged
         If Not IsNumeric(txtTCS17.Text) Then
             txtTCS17.Text = 0
+            txtTCS17.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS18.TextChanged
         If Not IsNumeric(txtTCS18.Text) Then
             txtTCS18.Text = 0
+            txtTCS18.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS19.TextChanged
         If Not IsNumeric(txtTCS19.Text) Then
             txtTCS19.Text = 0
+            txtTCS19.SelectAll()
         End If
     End Sub
 
     Private Sub txttcs20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCS20.TextChanged
         If Not IsNumeric(txtTCS20.Text) Then
             txtTCS20.Text = 0
+            txtTCS20.SelectAll()
         End If
     End Sub
 
     Private Sub txttct1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT1.TextChanged
         If Not IsNumeric(txtTCT1.Text) Then
             txtTCT1.Text = 0
+            txtTCT1.SelectAll()
         End If
     End Sub
 
     Private Sub txttct2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT2.TextChanged
         If Not IsNumeric(txtTCT2.Text) Then
             txtTCT2.Text = 0
+            txtTCT2.SelectAll()
         End If
     End Sub
 
     Private Sub txttct3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT3.TextChanged
         If Not IsNumeric(txtTCT3.Text) Then
             txtTCT3.Text = 0
+            txtTCT3.SelectAll()
         End If
     End Sub
 
     Private Sub txttct4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT4.TextChanged
         If Not IsNumeric(txtTCT4.Text) Then
             txtTCT4.Text = 0
+            txtTCT4.SelectAll()
         End If
     End Sub
 
     Private Sub txttct5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT5.TextChanged
         If Not IsNumeric(txtTCT5.Text) Then
             txtTCT5.Text = 0
+            txtTCT5.SelectAll()
         End If
     End Sub
 
     Private Sub txttct6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT6.TextChanged
         If Not IsNumeric(txtTCT6.Text) Then
             txtTCT6.Text = 0
+            txtTCT6.SelectAll()
         End If
     End Sub
 
     Private Sub txttct7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT7.TextChanged
         If Not IsNumeric(txtTCT7.Text) Then
             txtTCT7.Text = 0
+            txtTCT7.SelectAll()
         End If
     End Sub
 
     Private Sub txttct8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT8.TextChanged
         If Not IsNumeric(txtTCT8.Text) Then
             txtTCT8.Text = 0
+            txtTCT8.SelectAll()
         End If
     End Sub
 
     Private Sub txttct9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT9.TextChanged
         If Not IsNumeric(txtTCT9.Text) Then
             txtTCT9.Text = 0
+            txtTCT9.SelectAll()
         End If
     End Sub
 
     Private Sub txttct10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT10.TextChanged
         If Not IsNumeric(txtTCT10.Text) Then
             txtTCT10.Text = 0
+            txtTCT10.SelectAll()
         End If
     End Sub
 
     Private Sub txttct11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT11.TextChanged
         If Not IsNumeric(txtTCT11.Text) Then
             txtTCT11.Text = 0
+            txtTCT11.SelectAll()
         End If
     End Sub
 
     Private Sub txttct12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT12.TextChanged
         If Not IsNumeric(txtTCT12.Text) Then
             txtTCT12.Text = 0
+            txtTCT12.SelectAll()
         End If
     End Sub
 
     Private Sub txttct13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT13.TextChanged
         If Not IsNumeric(txtTCT13.Text) Then
             txtTCT13.Text = 0
+            txtTCT13.SelectAll()
         End If
     End Sub
 
     Private Sub txttct14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT14.TextChanged
         If Not IsNumeric(txtTCT14.Text) Then
             txtTCT14.Text = 0
+            txtTCT14.SelectAll()
         End If
     End Sub
 
     Private Sub txttct15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT15.TextChanged
         If Not IsNumeric(txtTCT15.Text) Then
             txtTCT15.Text = 0
+            txtTCT15.SelectAll()
         End If
     End Sub
 
     Private Sub txttct16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT16.TextChanged
         If Not IsNumeric(txtTCT16.Text) Then
             txtTCT16.Text = 0
+            txtTCT16.SelectAll()
         End If
     End Sub
 
     Private Sub txttct17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT17.TextChanged
         If Not IsNumeric(txtTCT17.Text) Then
             txtTCT17.Text = 0
+            txtTCT17.SelectAll()
         End If
     End Sub
 
     Private Sub txttct18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT18.TextChanged
         If Not IsNumeric(txtTCT18.Text) Then
             txtTCT18.Text = 0
+            txtTCT18.SelectAll()
         End If
     End Sub
 
     Private Sub txttct19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT19.TextChanged
         If Not IsNumeric(txtTCT19.Text) Then
             txtTCT19.Text = 0
+            txtTCT19.SelectAll()
         End If
     End Sub
 
     Private Sub txttct20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCT20.TextChanged
         If Not IsNumeric(txtTCT20.Text) Then
             txtTCT20.Text = 0
+            txtTCT20.SelectAll()
         End If
     End Sub
 
     Private Sub txttctr1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR1.TextChanged
         If Not IsNumeric(txtTCTR1.Text) Then
             txtTCTR1.Text = 0
+            txtTCTR1.SelectAll()
         End If
 
     End Sub
@@ -506,12 +546,14 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR2.TextChanged
         If Not IsNumeric(txtTCTR2.Text) Then
             txtTCTR2.Text = 0
+            txtTCTR2.SelectAll()
         End If
     End Sub
 
     Private Sub txttctr3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR3.TextChanged
         If Not IsNumeric(txtTCTR3.Text) Then
             txtTCTR3.Text = 0
+            txtTCTR3.SelectAll()
         End If
 
     End Sub
@@ -519,6 +561,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR4.TextChanged
         If Not IsNumeric(txtTCTR4.Text) Then
             txtTCTR4.Text = 0
+            txtTCTR4.SelectAll()
         End If
 
     End Sub
@@ -526,6 +569,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR5.TextChanged
         If Not IsNumeric(txtTCTR5.Text) Then
             txtTCTR5.Text = 0
+            txtTCTR5.SelectAll()
         End If
 
     End Sub
@@ -533,6 +577,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR6.TextChanged
         If Not IsNumeric(txtTCTR6.Text) Then
             txtTCTR6.Text = 0
+            txtTCTR6.SelectAll()
         End If
 
     End Sub
@@ -540,6 +585,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR7.TextChanged
         If Not IsNumeric(txtTCTR7.Text) Then
             txtTCTR7.Text = 0
+            txtTCTR7.SelectAll()
         End If
 
     End Sub
@@ -547,6 +593,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR8.TextChanged
         If Not IsNumeric(txtTCTR8.Text) Then
             txtTCTR8.Text = 0
+            txtTCTR8.SelectAll()
         End If
 
     End Sub
@@ -554,6 +601,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR9.TextChanged
         If Not IsNumeric(txtTCTR9.Text) Then
             txtTCTR9.Text = 0
+            txtTCTR9.SelectAll()
         End If
 
     End Sub
@@ -561,6 +609,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR10.TextChanged
         If Not IsNumeric(txtTCTR10.Text) Then
             txtTCTR10.Text = 0
+            txtTCTR10.SelectAll()
         End If
 
     End Sub
@@ -568,6 +617,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR11.TextChanged
         If Not IsNumeric(txtTCTR11.Text) Then
             txtTCTR11.Text = 0
+            txtTCTR11.SelectAll()
         End If
 
     End Sub
@@ -575,6 +625,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR12.TextChanged
         If Not IsNumeric(txtTCTR12.Text) Then
             txtTCTR12.Text = 0
+            txtTCTR12.SelectAll()
         End If
 
     End Sub
@@ -582,6 +633,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR13.TextChanged
         If Not IsNumeric(txtTCTR13.Text) Then
             txtTCTR13.Text = 0
+            txtTCTR13.SelectAll()
         End If
 
     End Sub
@@ -589,6 +641,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR14.TextChanged
         If Not IsNumeric(txtTCTR14.Text) Then
             txtTCTR14.Text = 0
+            txtTCTR14.SelectAll()
         End If
 
     End Sub
@@ -596,6 +649,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR15.TextChanged
         If Not IsNumeric(txtTCTR15.Text) Then
             txtTCTR15.Text = 0
+            txtTCTR15.SelectAll()
         End If
 
     End Sub
@@ -603,6 +657,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR16.TextChanged
         If Not IsNumeric(txtTCTR16.Text) Then
             txtTCTR16.Text = 0
+            txtTCTR16.SelectAll()
         End If
 
     End Sub
@@ -610,6 +665,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR17.TextChanged
         If Not IsNumeric(txtTCTR17.Text) Then
             txtTCTR17.Text = 0
+            txtTCTR17.SelectAll()
         End If
 
     End Sub
@@ -617,6 +673,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR18.TextChanged
         If Not IsNumeric(txtTCTR18.Text) Then
             txtTCTR18.Text = 0
+            txtTCTR18.SelectAll()
         End If
 
     End Sub
@@ -624,6 +681,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR19.TextChanged
         If Not IsNumeric(txtTCTR19.Text) Then
             txtTCTR19.Text = 0
+            txtTCTR19.SelectAll()
         End If
 
     End Sub
@@ -631,6 +689,7 @@ Partial Public Class UserDefinedTraffic
     Private Sub txttctr20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTCTR20.TextChanged
         If Not IsNumeric(txtTCTR20.Text) Then
             txtTCTR20.Text = 0
+            txtTCTR20.SelectAll()
         End If
 
     End Sub
