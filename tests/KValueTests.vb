@@ -75,4 +75,22 @@ Public Class KValueTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub ALayerWithNoTypeAndAnEmptyModulusTakesTheDefaultK()
+        FreshDatabase()
+        Dim f = Open(Of Form8)()
+        f.CBLayers.SelectedIndex = 1
+        f.txtMRSG1.Text = ""
+        f.txtSGTHK1.Text = "6"
+        Dim shown = Messages(Sub() f.Button1.PerformClick())
+        Assert.Equal("161", f.txtk.Text)
+        Assert.Contains("default k-value", Assert.Single(shown))
+
+        f.txtk.Text = ""
+        Messages(Sub() f.Button2.PerformClick())
+        f = Open(Of Form8)()
+        Assert.Equal("161", f.txtk.Text)
+        f.Close()
+    End Sub
+
 End Class

@@ -52,4 +52,16 @@ Public Class TrafficTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub AFigureTypedIntoAClearedBoxReplacesItsZero()
+        FreshDatabase()
+        Dim f = Open(Of UserDefinedTraffic)()
+        For Each cleared In {f.txtTCS1, f.txtTCTR20}
+            cleared.Text = ""
+            cleared.SelectedText = "5"
+            Assert.Equal("5", cleared.Text)
+        Next
+        f.Close()
+    End Sub
+
 End Class
