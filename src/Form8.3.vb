@@ -71,7 +71,7 @@ Partial Public Class Form8
         txtMRSG.Text = MRsg.ToString
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBLayers.SelectedIndexChanged
+    Private Sub CBLayers_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBLayers.SelectedIndexChanged
         ' The selected index is the number of subbase layers in use. Layers above that count are
         ' cleared and disabled, while layers up to it are only enabled and keep their entries.
         If CBLayers.SelectedIndex = 0 Then

@@ -25,7 +25,7 @@ Partial Public Class Form8
     ''' the box. This only runs on Leave, so changing the material or unit later does not recheck
     ''' the text here.
     ''' </summary>
-    Private Sub txtmrsg3_OnLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMRSG1.Leave, txtMRSG2.Leave, txtMRSG3.Leave
+    Private Sub txtMRSGLayer_OnLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMRSG1.Leave, txtMRSG2.Leave, txtMRSG3.Leave
 
         Dim MRSG1 As Double
         Dim box As TextBox = sender

@@ -9,7 +9,7 @@ Partial Public Class FrmFatigueErosionCalc2
     ''' fixed order, on one shared connection. It only displays stored values and never writes back
     ''' to the database.
     ''' </summary>
-    Private Sub FrmFatigueErosionCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmFatigueErosionCalc2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Opened once for all readers below, so every command must be bound to OleDbConnection1 or
         ' it will fail when it executes.
         OleDbConnection1.Open()

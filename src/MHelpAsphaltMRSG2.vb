@@ -10,7 +10,7 @@ Partial Public Class MHelpAsphaltMRSG2
 
     End Sub
 
-    Private Sub HelpAsphaltMRSG2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MHelpAsphaltMRSG2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         OleDbConnection1.Open()
         Try

@@ -13,7 +13,7 @@ Public Class Rounding2
 
     End Sub
 
-    Private Sub rounding_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Rounding2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' All readers share this one connection, so each must be closed before the next command
         ' runs.
         OleDbConnection1.Open()

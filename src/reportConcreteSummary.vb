@@ -22,7 +22,7 @@ Public Class ReportConcreteSummary
     ''' The report is picked once, at load. Changes to the Reports table show only when the form is
     ''' opened again.
     ''' </summary>
-    Private Sub FrmConcreteSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReportConcreteSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Both values stay 0 when their row is missing. Report type 0 matches no file, so the
         ' viewer keeps the Nothing source set at design time.
         Dim reportType As Double
