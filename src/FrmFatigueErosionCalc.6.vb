@@ -550,9 +550,7 @@ Partial Public Class FrmFatigueErosionCalc
             txtthickness.Text = ResultsReader(0)
             txtttlfatigue.Text = ResultsReader(1)
             txtttlerosion.Text = ResultsReader(2)
-            ' The cast sets the value through Control.Text. A Text member that the declared type
-            ' of txtCDTUnits introduces with Shadows is therefore not the one called.
-            CType(txtCDTUnits, Control).Text = ResultsReader(3)
+            txtCDTUnits.Text = ResultsReader(3)
             txtTrafCat2.Text = ResultsReader(4)
 
         End If
