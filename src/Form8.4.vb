@@ -1286,8 +1286,7 @@ Partial Public Class Form8
         If CBLayers.SelectedIndex = 1 Then
             ' Parses the box written during the modulus check, so the clamped value is the one
             ' scaled. If no type is chosen for layer 1, the text is used as typed.
-            Double.TryParse(txtMRSG1.Text, MRSG1)
-            MRSG1 = MRSG1 * convertermodulus_r_k
+            If Double.TryParse(txtMRSG1.Text, MRSG1) Then MRSG1 = MRSG1 * convertermodulus_r_k
             ' Thickness has only a lower bound, 2 in or 50 mm. No upper limit is applied.
             If RadMetric.Checked = False Then
                 Try
@@ -1366,8 +1365,7 @@ Partial Public Class Form8
         ' same thickness rules.
         If CBLayers.SelectedIndex = 2 Then
             ' Reads the box written during the modulus check and scales it to psi.
-            Double.TryParse(txtMRSG1.Text, MRSG1)
-            MRSG1 = MRSG1 * convertermodulus_r_k
+            If Double.TryParse(txtMRSG1.Text, MRSG1) Then MRSG1 = MRSG1 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK1 = Double.Parse(txtSGTHK1.Text)
@@ -1410,8 +1408,7 @@ Partial Public Class Form8
             ' below.
             SGTHK1 = Double.Parse(txtSGTHK1.Text) * convertervalue
             ' If no type is chosen for layer 2, this is the text as typed.
-            Double.TryParse(txtMRSG2.Text, MRSG2)
-            MRSG2 = MRSG2 * convertermodulus_r_k
+            If Double.TryParse(txtMRSG2.Text, MRSG2) Then MRSG2 = MRSG2 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK2 = Double.Parse(txtSGTHK2.Text)
@@ -1480,8 +1477,7 @@ Partial Public Class Form8
         ' Three layers: the same layer-1 and layer-2 rules as before, then layer 3.
         If CBLayers.SelectedIndex = 3 Then
             ' Reads the checked box and scales it to psi.
-            Double.TryParse(txtMRSG1.Text, MRSG1)
-            MRSG1 = MRSG1 * convertermodulus_r_k
+            If Double.TryParse(txtMRSG1.Text, MRSG1) Then MRSG1 = MRSG1 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK1 = Double.Parse(txtSGTHK1.Text)
@@ -1523,8 +1519,7 @@ Partial Public Class Form8
             ' Converted to inches before layer 2 is read.
             SGTHK1 = Double.Parse(txtSGTHK1.Text) * convertervalue
             ' Scaled to psi like layer 1.
-            Double.TryParse(txtMRSG2.Text, MRSG2)
-            MRSG2 = MRSG2 * convertermodulus_r_k
+            If Double.TryParse(txtMRSG2.Text, MRSG2) Then MRSG2 = MRSG2 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK2 = Double.Parse(txtSGTHK2.Text)
@@ -1566,8 +1561,7 @@ Partial Public Class Form8
             ' Converted to inches before layer 3 is read.
             SGTHK2 = Double.Parse(txtSGTHK2.Text) * convertervalue
             ' If no type is chosen for layer 3, this is the text as typed.
-            Double.TryParse(txtMRSG3.Text, MRSG3)
-            MRSG3 = MRSG3 * convertermodulus_r_k
+            If Double.TryParse(txtMRSG3.Text, MRSG3) Then MRSG3 = MRSG3 * convertermodulus_r_k
             If RadMetric.Checked = False Then
                 Try
                     SGTHK3 = Double.Parse(txtSGTHK3.Text)
