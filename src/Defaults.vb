@@ -192,17 +192,17 @@ Partial Public Class Defaults
             MessageBox.Show("You did not enter a number for Slab Reliability.  A default value of 25% will be used.")
             slabsVariable = -9999999
         End Try
-        ' And binds tighter than Or, so this is (x < 1 And x > -9999999) Or x > 100. The sentinel
+        ' And binds tighter than Or, so this is (x < 0.01 And x > -9999999) Or x > 50. The sentinel
         ' -9999999 marks text that would not parse, so no range warning is shown for it.
-        If slabsVariable < 1 And slabsVariable > -9999999 Or slabsVariable > 100 Then
+        If slabsVariable < 0.01 And slabsVariable > -9999999 Or slabsVariable > 50 Then
             MessageBox.Show("Slab Reliability specified is out of acceptable range.  Refer to slab reliability help for recommendation.  The absolute range is 0.01-50%.  The value you input will be adjusted to fall within the absolute range.")
         End If
         ' The sentinel must be replaced before clamping, or it would become 0.01 instead of 25.
         If slabsVariable = -9999999 Then
             slabsVariable = 25
         End If
-        ' Final bounds are 0.01 to 50. For example, 0 warns and becomes 0.01, 150 warns and
-        ' becomes 50, and 75 becomes 50 with no warning.
+        ' Final bounds are 0.01 to 50. For example, 0 warns and becomes 0.01, and 75 warns and
+        ' becomes 50.
         If slabsVariable < 0.01 Then
             slabsVariable = 0.01
         End If

@@ -62,11 +62,11 @@ Public Class SettingsTests
         f.txtslabs.Text = ""
         Assert.StartsWith("You did not enter a number for Slab", Assert.Single(Messages(Sub() Leave(f.txtslabs))))
         Assert.Equal("25", f.txtslabs.Text)
-        f.txtslabs.Text = "150"
+        f.txtslabs.Text = "75"
         Assert.Contains("0.01-50%", Assert.Single(Messages(Sub() Leave(f.txtslabs))))
         Assert.Equal("50", f.txtslabs.Text)
         f.txtslabs.Text = "0.5"
-        Assert.Single(Messages(Sub() Leave(f.txtslabs)))
+        Assert.Empty(Messages(Sub() Leave(f.txtslabs)))
         Assert.Equal("0.5", f.txtslabs.Text)
 
         f.txtterminal.Text = "7"
