@@ -36,7 +36,7 @@ Partial Public Class Form8
 
         ' The eight index blocks are separate Ifs, but only the one equal to SelectedIndex runs.
         ' With no selection (-1), the text is left exactly as typed.
-        If layer.SelectedIndex = 0 Then 'crushed stone
+        If layer.SelectedIndex = 0 Then 'Econocrete / Lean Concrete Base
 
             ' The psi branch is taken whenever RadMetric is unchecked, so it also applies when
             ' neither unit button is checked.
@@ -143,7 +143,7 @@ Partial Public Class Form8
         ' Every material block repeats the same steps in the same order: parse, warn, default,
         ' clamp low, clamp high, write back. The limits in each MessageBox text are typed
         ' separately from the numbers in the tests, so change both together.
-        If layer.SelectedIndex = 1 Then 'coarse graind soil
+        If layer.SelectedIndex = 1 Then 'Cement Treated Base
 
             If RadMetric.Checked = False Then
 
@@ -228,7 +228,7 @@ Partial Public Class Form8
         End If
 
 
-        If layer.SelectedIndex = 2 Then 'sand
+        If layer.SelectedIndex = 2 Then 'Hot-Mix Asphalt Base
 
             If RadMetric.Checked = False Then
 
@@ -313,7 +313,7 @@ Partial Public Class Form8
 
         ' Indices 3 and 4 both carry the comment silt, but they have different limits. The index
         ' alone decides which set applies.
-        If layer.SelectedIndex = 3 Then 'silt 
+        If layer.SelectedIndex = 3 Then 'Cement Stabilized Subgrade
 
             If RadMetric.Checked = False Then
 
@@ -392,7 +392,7 @@ Partial Public Class Form8
 
         ' This range (40,000-300,000 psi, 275-2,100 MPa) is narrower than the one for index 3, and
         ' so is its default.
-        If layer.SelectedIndex = 4 Then 'silt
+        If layer.SelectedIndex = 4 Then 'Bituminous Stabilized Mixture
 
             If RadMetric.Checked = False Then
 
@@ -469,7 +469,7 @@ Partial Public Class Form8
         End If
 
 
-        If layer.SelectedIndex = 5 Then 'clay
+        If layer.SelectedIndex = 5 Then 'Lime Stabilized Subgrade/Subbase
 
             If RadMetric.Checked = False Then
 
@@ -546,7 +546,7 @@ Partial Public Class Form8
         End If
 
 
-        If layer.SelectedIndex = 6 Then 'sat clay
+        If layer.SelectedIndex = 6 Then 'Unbound Compacted Granular Materials
 
             If RadMetric.Checked = False Then
 
@@ -625,7 +625,7 @@ Partial Public Class Form8
 
         ' In most blocks the default is the midpoint of the range. Here 22,000 psi is used, while
         ' the midpoint of 3,000-40,000 is 21,500.
-        If layer.SelectedIndex = 7 Then 'peat
+        If layer.SelectedIndex = 7 Then 'Fine Graded or Natural Subgrade (not in the combos)
 
             If RadMetric.Checked = False Then
 
