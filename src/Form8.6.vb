@@ -311,8 +311,6 @@ Partial Public Class Form8
         End If
 
 
-        ' Indices 3 and 4 both carry the comment silt, but they have different limits. The index
-        ' alone decides which set applies.
         If layer.SelectedIndex = 3 Then 'Cement Stabilized Subgrade
 
             If RadMetric.Checked = False Then
